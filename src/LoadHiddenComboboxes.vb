@@ -56,7 +56,7 @@ Module LoadHiddenComboboxes
             MainForm.pathCB12.Items.Add(item)
         Next
 
-        For Each item In My.Settings.pathCB11Collection
+        For Each item In My.Settings.pathCBIntroCollection
             MainForm.pathCBintro.Items.Add(item)
         Next
 

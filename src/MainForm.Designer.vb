@@ -30,6 +30,7 @@ Partial Class MainForm
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CustomizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ThemesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OptionsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClearAllSoundsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ClearAllButtonLabelsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -140,7 +141,7 @@ Partial Class MainForm
         '
         'ToolsToolStripMenuItem
         '
-        Me.ToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomizeToolStripMenuItem, Me.OptionsToolStripMenuItem1})
+        Me.ToolsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CustomizeToolStripMenuItem, Me.ThemesToolStripMenuItem, Me.OptionsToolStripMenuItem1})
         Me.ToolsToolStripMenuItem.Name = "ToolsToolStripMenuItem"
         Me.ToolsToolStripMenuItem.Size = New System.Drawing.Size(48, 20)
         Me.ToolsToolStripMenuItem.Text = "&Tools"
@@ -150,6 +151,12 @@ Partial Class MainForm
         Me.CustomizeToolStripMenuItem.Name = "CustomizeToolStripMenuItem"
         Me.CustomizeToolStripMenuItem.Size = New System.Drawing.Size(116, 22)
         Me.CustomizeToolStripMenuItem.Text = "&Setup"
+        '
+        'ThemesToolStripMenuItem
+        '
+        Me.ThemesToolStripMenuItem.Name = "ThemesToolStripMenuItem"
+        Me.ThemesToolStripMenuItem.Size = New System.Drawing.Size(116, 22)
+        Me.ThemesToolStripMenuItem.Text = "T&hemes"
         '
         'OptionsToolStripMenuItem1
         '
@@ -231,7 +238,6 @@ Partial Class MainForm
         Me.ComboBox1.MaxDropDownItems = 100
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(121, 21)
-        Me.ComboBox1.Sorted = True
         Me.ComboBox1.TabIndex = 5
         '
         'ComboBox2
@@ -474,7 +480,6 @@ Partial Class MainForm
         Me.pathCB1.MaxDropDownItems = 100
         Me.pathCB1.Name = "pathCB1"
         Me.pathCB1.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB1.Sorted = True
         Me.pathCB1.TabIndex = 36
         '
         'HiddenComboBoxes
@@ -510,7 +515,6 @@ Partial Class MainForm
         Me.pathCBexit.MaxDropDownItems = 100
         Me.pathCBexit.Name = "pathCBexit"
         Me.pathCBexit.Size = New System.Drawing.Size(105, 21)
-        Me.pathCBexit.Sorted = True
         Me.pathCBexit.TabIndex = 51
         '
         'pathCBsponsors
@@ -520,7 +524,6 @@ Partial Class MainForm
         Me.pathCBsponsors.MaxDropDownItems = 100
         Me.pathCBsponsors.Name = "pathCBsponsors"
         Me.pathCBsponsors.Size = New System.Drawing.Size(105, 21)
-        Me.pathCBsponsors.Sorted = True
         Me.pathCBsponsors.TabIndex = 50
         '
         'pathCBbump
@@ -530,7 +533,6 @@ Partial Class MainForm
         Me.pathCBbump.MaxDropDownItems = 100
         Me.pathCBbump.Name = "pathCBbump"
         Me.pathCBbump.Size = New System.Drawing.Size(105, 21)
-        Me.pathCBbump.Sorted = True
         Me.pathCBbump.TabIndex = 49
         '
         'pathCBintro
@@ -540,7 +542,6 @@ Partial Class MainForm
         Me.pathCBintro.MaxDropDownItems = 100
         Me.pathCBintro.Name = "pathCBintro"
         Me.pathCBintro.Size = New System.Drawing.Size(105, 21)
-        Me.pathCBintro.Sorted = True
         Me.pathCBintro.TabIndex = 48
         '
         'pathCB12
@@ -550,7 +551,6 @@ Partial Class MainForm
         Me.pathCB12.MaxDropDownItems = 100
         Me.pathCB12.Name = "pathCB12"
         Me.pathCB12.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB12.Sorted = True
         Me.pathCB12.TabIndex = 47
         '
         'pathCB11
@@ -560,7 +560,6 @@ Partial Class MainForm
         Me.pathCB11.MaxDropDownItems = 100
         Me.pathCB11.Name = "pathCB11"
         Me.pathCB11.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB11.Sorted = True
         Me.pathCB11.TabIndex = 46
         '
         'pathCB10
@@ -570,7 +569,6 @@ Partial Class MainForm
         Me.pathCB10.MaxDropDownItems = 100
         Me.pathCB10.Name = "pathCB10"
         Me.pathCB10.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB10.Sorted = True
         Me.pathCB10.TabIndex = 45
         '
         'pathCB9
@@ -580,7 +578,6 @@ Partial Class MainForm
         Me.pathCB9.MaxDropDownItems = 100
         Me.pathCB9.Name = "pathCB9"
         Me.pathCB9.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB9.Sorted = True
         Me.pathCB9.TabIndex = 44
         '
         'pathCB8
@@ -590,7 +587,6 @@ Partial Class MainForm
         Me.pathCB8.MaxDropDownItems = 100
         Me.pathCB8.Name = "pathCB8"
         Me.pathCB8.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB8.Sorted = True
         Me.pathCB8.TabIndex = 43
         '
         'pathCB7
@@ -600,7 +596,6 @@ Partial Class MainForm
         Me.pathCB7.MaxDropDownItems = 100
         Me.pathCB7.Name = "pathCB7"
         Me.pathCB7.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB7.Sorted = True
         Me.pathCB7.TabIndex = 42
         '
         'pathCB6
@@ -610,7 +605,6 @@ Partial Class MainForm
         Me.pathCB6.MaxDropDownItems = 100
         Me.pathCB6.Name = "pathCB6"
         Me.pathCB6.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB6.Sorted = True
         Me.pathCB6.TabIndex = 41
         '
         'pathCB5
@@ -620,7 +614,6 @@ Partial Class MainForm
         Me.pathCB5.MaxDropDownItems = 100
         Me.pathCB5.Name = "pathCB5"
         Me.pathCB5.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB5.Sorted = True
         Me.pathCB5.TabIndex = 40
         '
         'pathCB4
@@ -630,7 +623,6 @@ Partial Class MainForm
         Me.pathCB4.MaxDropDownItems = 100
         Me.pathCB4.Name = "pathCB4"
         Me.pathCB4.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB4.Sorted = True
         Me.pathCB4.TabIndex = 39
         '
         'pathCB3
@@ -640,7 +632,6 @@ Partial Class MainForm
         Me.pathCB3.MaxDropDownItems = 100
         Me.pathCB3.Name = "pathCB3"
         Me.pathCB3.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB3.Sorted = True
         Me.pathCB3.TabIndex = 38
         '
         'pathCB2
@@ -650,7 +641,6 @@ Partial Class MainForm
         Me.pathCB2.MaxDropDownItems = 100
         Me.pathCB2.Name = "pathCB2"
         Me.pathCB2.Size = New System.Drawing.Size(105, 21)
-        Me.pathCB2.Sorted = True
         Me.pathCB2.TabIndex = 37
         '
         'Button1
@@ -928,5 +918,6 @@ Partial Class MainForm
     Friend WithEvents ViewEULAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents CreateDesktopShortcutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThemesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -201,6 +201,12 @@ Public Class MainForm
 
     End Sub
 
+    Private Sub ThemesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThemesToolStripMenuItem.Click
+
+        themes.showThemesForm()
+
+    End Sub
+
     Private Sub ClearAllSoundsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearAllSoundsToolStripMenuItem.Click
 
         ClearSounds.ClearAllSounds()

@@ -10,14 +10,14 @@ Public Class frmThemes
     ''' </summary>
     Public Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles lightTheme.CheckedChanged
         If lightTheme.Checked Then
-            theme.themeName = "light"
-            defaultTheme(theme.themeName)
+            themes.theme.themeName = "light"
+            defaultTheme(themes.theme.themeName)
         Else
-            theme.themeName = "dark"
-            defaultTheme(theme.themeName)
+            themes.theme.themeName = "dark"
+            defaultTheme(themes.theme.themeName)
         End If
         ' Saved so the theme can be restored from settings.
-        My.Settings.lastTheme = theme.themeName
+        My.Settings.lastTheme = themes.theme.themeName
         My.Settings.Save()
         MainForm.setTheme()
 
