@@ -87,7 +87,7 @@ Public Class SetupTests
         Assert.All(buttons, Sub(b) Assert.Null(b.Image))
         main.Hide()
         main = Restart()
-        Assert.All(buttons.Select(Function(b) main.Controls.Find(b.Name, True).Single()), Sub(b) Assert.Null(CType(b, Button).Image))
+        Assert.All({main.btnPlay1, main.btnPlay12, main.btnPlayIntro, main.btnPlayBump, main.btnPlaySponsors, main.btnPlayExit}, Sub(b) Assert.Null(b.Image))
         Assert.False(MyProject.Forms.Setup.CheckBoxBtnImagesOn.Checked)
 
         MyProject.Forms.Setup.CheckBoxBtnImagesOn.Checked = True
