@@ -29,6 +29,8 @@ Public Class MainForm
 
        'When the program is run for the first time show the EULA
        If My.Settings.firstRun = True Then EULA.ShowDialog()
+        ' Mono leaves the owner disabled when a modal form is hidden rather than closed.
+        Me.Enabled = True
 
         'Enable the timer to update the total number of sound files used
         Timer1.Enabled = True
@@ -1190,7 +1192,11 @@ Public Class MainForm
         ' view.
         EULA.CheckBoxAcceptEULA.Checked = True
         EULA.CheckBoxAcceptEULA.Enabled = False
+        ' Mono keeps a hidden dialog's DialogResult, so its next Hide would close it and end the
+        ' program, and it leaves the owner disabled.
+        EULA.DialogResult = DialogResult.None
         EULA.ShowDialog()
+        Me.Enabled = True
 
     End Sub
 

@@ -23,6 +23,7 @@ Public Class EulaTests
         Assert.True(runLockedBeforeAccept)
         Assert.True(unlockedByAccept)
         Assert.True(main.Visible)
+        Assert.True(main.Enabled)
         Assert.False(MyProject.Forms.EULA.Visible)
         MySettings.Default.Reload()
         Assert.False(MySettings.Default.firstRun)
@@ -45,7 +46,12 @@ Public Class EulaTests
 
     <Fact>
     Sub ViewEulaShowsItAcceptedWithCloseInPlaceOfQuit()
-        Fresh()
+        Fresh(firstRun:=True)
+        WhenShown(Function() MyProject.Forms.EULA,
+                  Sub(eula)
+                      MyProject.Forms.EULA.CheckBoxAcceptEULA.Checked = True
+                      MyProject.Forms.EULA.btnRunProgram.PerformClick()
+                  End Sub)
         Dim main = Start()
         Dim state As String = Nothing
         WhenShown(Function() MyProject.Forms.EULA,
@@ -60,6 +66,14 @@ Public Class EulaTests
 
         Assert.Equal("False,True,False,False,True,False", state)
         Assert.False(MyProject.Forms.EULA.Visible)
+        Assert.True(main.Enabled)
+
+        ' A second view of the same EULA; were its Hide taken for a close, End would stop the test run.
+        WhenShown(Function() MyProject.Forms.EULA, Sub(eula) MyProject.Forms.EULA.btnClose.PerformClick())
+        main.ViewEULAToolStripMenuItem.PerformClick()
+
+        Assert.False(MyProject.Forms.EULA.Visible)
+        Assert.True(main.Enabled)
         Assert.False(MySettings.Default.firstRun)
         main.Hide()
     End Sub
