@@ -98,10 +98,10 @@ Public Class EULA
 
                 MsgBox("Soundboard Desktop Shortcut has been created.")
             Catch ex As Exception
-                MsgBox("Could not create the shortcut.", MsgBoxStyle.OkOnly, MessageBoxIcon.Error)
+                MsgBox("Could not create the shortcut.", MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
             End Try
         Else
-            MsgBox("Shortcut already exists!", MsgBoxStyle.OkOnly, MessageBoxIcon.Error)
+            MsgBox("Shortcut already exists!", MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical)
         End If
     End Sub
 

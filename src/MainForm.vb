@@ -175,7 +175,7 @@ Public Class MainForm
         'Save the Setting if any changes have occured since loading
         My.Settings.Save()
         ' Settings are saved here before Close because MainForm_FormClosed ends the process with
-        ' End; closing from the title bar reaches End without this save.
+        ' End; it saves them the same way for a close from the title bar.
         Me.Close()
 
     End Sub
@@ -1156,6 +1156,11 @@ Public Class MainForm
 
     'Force app shutdown 
     Private Sub MainForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' The title bar's close comes here without the Close button's save, so the lists are saved
+        ' here too before End.
+        SaveHiddenComboboxes.SaveHiddenComboboxContents()
+        SaveVisibleComboboxes.SaveVisibleComboBoxContents()
+        My.Settings.Save()
         End
     End Sub
 

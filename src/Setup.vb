@@ -119,6 +119,8 @@ Public Class Setup
 
     Sub ListBoxSetupButtons_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles ListBoxSetupButtons.KeyDown
 
+        ' A mouse click moves the selection without updating MySelectedIndex.
+        MySelectedIndex = Me.ListBoxSetupButtons.SelectedIndex
         Select Case e.KeyCode
 
             Case Keys.Up

@@ -35,7 +35,7 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Sub UpOnTheFirstItemWrapsToOutroAndDownOnOutroToTheFirst()
+    Sub UpOnTheFirstItemWrapsToOutroDownOnOutroToTheFirstAndKeysStepFromAClickedItem()
         Fresh()
         Dim main = Start()
         Dim setup = MyProject.Forms.Setup
@@ -47,6 +47,10 @@ Public Class SetupTests
         Assert.Equal(0, setup.ListBoxSetupButtons.SelectedIndex)
         setup.ListBoxSetupButtons_KeyDown(setup.ListBoxSetupButtons, New KeyEventArgs(Keys.Down))
         Assert.Equal(1, setup.ListBoxSetupButtons.SelectedIndex)
+        ' A click moves the selection; the next key steps on from there.
+        setup.ListBoxSetupButtons.SelectedIndex = 5
+        setup.ListBoxSetupButtons_KeyDown(setup.ListBoxSetupButtons, New KeyEventArgs(Keys.Down))
+        Assert.Equal(6, setup.ListBoxSetupButtons.SelectedIndex)
         setup.Close()
         main.Hide()
     End Sub
