@@ -11,7 +11,7 @@ Public Class EULA
     ''' Acceptance is one-way. The box is forced on and disabled so it cannot be unticked, and Quit
     ''' is hidden.
     ''' </summary>
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxAcceptEULA.CheckedChanged
+    Private Sub CheckBoxAcceptEULA_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxAcceptEULA.CheckedChanged
         CheckBoxAcceptEULA.Checked = True
         CheckBoxAcceptEULA.Enabled = False
         btnQuit.Visible = False

@@ -8,7 +8,7 @@ Public Class frmThemes
     ''' Wired only to lightTheme: both radio buttons share Panel1, so switching either way raises
     ''' this one event.
     ''' </summary>
-    Public Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles lightTheme.CheckedChanged
+    Public Sub lightTheme_CheckedChanged(sender As Object, e As EventArgs) Handles lightTheme.CheckedChanged
         If lightTheme.Checked Then
             themes.theme.themeName = "light"
             defaultTheme(themes.theme.themeName)
