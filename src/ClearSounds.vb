@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports System.IO
 ''' <summary>
 ''' Empties every sound list on the main form and resets each list's visible text, but only after
 ''' the user confirms.
@@ -15,12 +13,11 @@ Module ClearSounds
         Dim str, str2 As String
         Dim Iconst As Integer
 
-        Str = "Warning - This will clear ALL sound lists! Select OK to continue or else select CANCEL to abort this operation."
-        Str2 = "Clear All Sound Files From Lists"
-        iconst = 305
-        ' 305 is 1 (OK and Cancel) + 48 (exclamation icon) + 256 (second button is the default),
-        ' so pressing Enter picks Cancel and nothing is cleared by accident.
-        IntResponse = MsgBox(Str, Iconst, str2)
+        str = "Warning - This will clear ALL sound lists! Select OK to continue or else select CANCEL to abort this operation."
+        str2 = "Clear All Sound Files From Lists"
+        ' Cancel, the second button, is the default, so pressing Enter clears nothing by accident.
+        Iconst = MsgBoxStyle.OkCancel Or MsgBoxStyle.Exclamation Or MsgBoxStyle.DefaultButton2
+        IntResponse = MsgBox(str, Iconst, str2)
         ' Only OK changes anything. Any other result leaves all lists and paths as they were.
         Select Case IntResponse
             Case vbOK

@@ -72,11 +72,10 @@ Public Class MainForm
         countSoundFiles()
 
         'Set the theme using the last saved theme
-        Dim themeName As String = My.Settings.lastTheme.ToString()
         ' setTheme only reads themes.theme, so the saved theme name is handed to defaultTheme
         ' first. Calling setTheme earlier would paint the form with whatever themes.theme held
         ' before.
-        themes.defaultTheme(themeName)
+        themes.defaultTheme(My.Settings.lastTheme)
         setTheme()
 
         'Check if the shortcut has already been created by checking the Boolean variable
@@ -98,10 +97,9 @@ Public Class MainForm
         ' Only files directly inside the folder are listed. Subfolders are not entered and no
         ' extension filter is applied, so every file there, sound or not, is added to the slot. An
         ' empty folder gives an empty array and adds nothing.
-        Dim fileEntries As String() = System.IO.Directory.GetFiles(targetDirectory)
         ' FolderFiles is shared and replaced on each call, so the caller must read it before the
         ' next folder is processed.
-        FolderFiles = fileEntries.ToArray
+        FolderFiles = Directory.GetFiles(targetDirectory)
     End Sub
 
     'EVENT HANDLERS

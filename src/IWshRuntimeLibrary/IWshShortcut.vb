@@ -1,4 +1,3 @@
-Imports CyneRo
 Imports System.Runtime.InteropServices
 
 Namespace Global.IWshRuntimeLibrary
