@@ -36,7 +36,7 @@ Public Class MainForm
         Timer1.Enabled = True
 
         'Set the forms size
-        SetSartupSizePosition.StartSizePosition()
+        SetStartupSizePosition.StartSizePosition()
 
         'Set the Sound buttons images
         'If the conditions are false the system defaults

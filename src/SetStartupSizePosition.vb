@@ -1,4 +1,4 @@
-Module SetSartupSizePosition
+Module SetStartupSizePosition
     Public Sub StartSizePosition()
 
         'Resize windows on first run
